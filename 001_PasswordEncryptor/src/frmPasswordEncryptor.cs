@@ -80,16 +80,16 @@ namespace PasswordEncryptor {
 
                 if (okayToProceed) {
                     //encrypt
-                    Crypto t = new Crypto();
+                    Crypto crypto = new Crypto();
                     string proxyusername = txtUsername.Text;
                     // Both passwords are encrypted with the same key; the usernames are stored as
                     // typed.
-                    string proxypassword = t.Encrypt(txtPassword.Text, cryptoKey);
+                    string proxypassword = crypto.Encrypt(txtPassword.Text, cryptoKey);
 
 
                     string webserviceusername = txtWSUserName.Text;
-                    string webservicepassword = t.Encrypt(txtWSPassword.Text, cryptoKey);
-                    t = null;
+                    string webservicepassword = crypto.Encrypt(txtWSPassword.Text, cryptoKey);
+                    crypto = null;
 
                     //Go through the steps to replace all encrypted passwords with updated encrypted passwords.
 
@@ -100,32 +100,32 @@ namespace PasswordEncryptor {
                     XMLDoc.Load(txtSBX1Folder.Text + "\\SBX1.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode myNode = default(XmlNode);
+                    XmlNode sectionNode = default(XmlNode);
                     // The settings section name includes the program's own name, so each file is
                     // searched under its own path. If the section is absent the file is still
                     // saved, with no values changed and no warning.
-                    myNode = XMLDoc.SelectSingleNode("/configuration/userSettings/SBX1.My.MySettings");
-                    if (myNode != null) {
+                    sectionNode = XMLDoc.SelectSingleNode("/configuration/userSettings/SBX1.My.MySettings");
+                    if (sectionNode != null) {
                         // Every child must carry a name attribute; a child without one, such as a
                         // comment node, makes Attributes["name"] null and aborts the whole run
                         // through the catch.
-                        foreach (XmlNode rootNode in myNode.ChildNodes) {
-                            if (rootNode.Attributes["name"].Value == "ProxyServerUserName") {
+                        foreach (XmlNode settingNode in sectionNode.ChildNodes) {
+                            if (settingNode.Attributes["name"].Value == "ProxyServerUserName") {
                                 // Writes into the first child of the setting node. A setting whose
                                 // value element is missing throws here.
-                                rootNode.ChildNodes[0].InnerText = proxyusername;
+                                settingNode.ChildNodes[0].InnerText = proxyusername;
                             }
 
-                            if (rootNode.Attributes["name"].Value == "ProxyServerPassword") {
-                                rootNode.ChildNodes[0].InnerText = proxypassword;
+                            if (settingNode.Attributes["name"].Value == "ProxyServerPassword") {
+                                settingNode.ChildNodes[0].InnerText = proxypassword;
                             }
 
-                            if (rootNode.Attributes["name"].Value == "SBUserName") {
-                                rootNode.ChildNodes[0].InnerText = webserviceusername;
+                            if (settingNode.Attributes["name"].Value == "SBUserName") {
+                                settingNode.ChildNodes[0].InnerText = webserviceusername;
                             }
 
-                            if (rootNode.Attributes["name"].Value == "SBPassword") {
-                                rootNode.ChildNodes[0].InnerText = webservicepassword;
+                            if (settingNode.Attributes["name"].Value == "SBPassword") {
+                                settingNode.ChildNodes[0].InnerText = webservicepassword;
                             }
                         }
                     }
@@ -138,25 +138,25 @@ namespace PasswordEncryptor {
                     XMLDoc2.Load(txtSBX2Folder.Text + "\\SBX2.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode myNode2 = default(XmlNode);
+                    XmlNode sectionNode2 = default(XmlNode);
                     // Same steps as for SBX1, against the SBX2 file and settings section.
-                    myNode2 = XMLDoc2.SelectSingleNode("/configuration/userSettings/SBX2.My.MySettings");
-                    if (myNode2 != null) {
-                        foreach (XmlNode rootNode2 in myNode2.ChildNodes) {
-                            if (rootNode2.Attributes["name"].Value == "ProxyServerUserName") {
-                                rootNode2.ChildNodes[0].InnerText = proxyusername;
+                    sectionNode2 = XMLDoc2.SelectSingleNode("/configuration/userSettings/SBX2.My.MySettings");
+                    if (sectionNode2 != null) {
+                        foreach (XmlNode settingNode2 in sectionNode2.ChildNodes) {
+                            if (settingNode2.Attributes["name"].Value == "ProxyServerUserName") {
+                                settingNode2.ChildNodes[0].InnerText = proxyusername;
                             }
 
-                            if (rootNode2.Attributes["name"].Value == "ProxyServerPassword") {
-                                rootNode2.ChildNodes[0].InnerText = proxypassword;
+                            if (settingNode2.Attributes["name"].Value == "ProxyServerPassword") {
+                                settingNode2.ChildNodes[0].InnerText = proxypassword;
                             }
 
-                            if (rootNode2.Attributes["name"].Value == "SBUserName") {
-                                rootNode2.ChildNodes[0].InnerText = webserviceusername;
+                            if (settingNode2.Attributes["name"].Value == "SBUserName") {
+                                settingNode2.ChildNodes[0].InnerText = webserviceusername;
                             }
 
-                            if (rootNode2.Attributes["name"].Value == "SBPassword") {
-                                rootNode2.ChildNodes[0].InnerText = webservicepassword;
+                            if (settingNode2.Attributes["name"].Value == "SBPassword") {
+                                settingNode2.ChildNodes[0].InnerText = webservicepassword;
                             }
                         }
                     }
@@ -167,25 +167,25 @@ namespace PasswordEncryptor {
                     XMLDoc3.Load(txtSBX3Folder.Text + "\\SBX3.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode myNode3 = default(XmlNode);
+                    XmlNode sectionNode3 = default(XmlNode);
                     // Same steps as for SBX1, against the SBX3 file and settings section.
-                    myNode3 = XMLDoc3.SelectSingleNode("/configuration/userSettings/SBX3.My.MySettings");
-                    if (myNode3 != null) {
-                        foreach (XmlNode rootNode3 in myNode3.ChildNodes) {
-                            if (rootNode3.Attributes["name"].Value == "ProxyServerUserName") {
-                                rootNode3.ChildNodes[0].InnerText = proxyusername;
+                    sectionNode3 = XMLDoc3.SelectSingleNode("/configuration/userSettings/SBX3.My.MySettings");
+                    if (sectionNode3 != null) {
+                        foreach (XmlNode settingNode3 in sectionNode3.ChildNodes) {
+                            if (settingNode3.Attributes["name"].Value == "ProxyServerUserName") {
+                                settingNode3.ChildNodes[0].InnerText = proxyusername;
                             }
 
-                            if (rootNode3.Attributes["name"].Value == "ProxyServerPassword") {
-                                rootNode3.ChildNodes[0].InnerText = proxypassword;
+                            if (settingNode3.Attributes["name"].Value == "ProxyServerPassword") {
+                                settingNode3.ChildNodes[0].InnerText = proxypassword;
                             }
 
-                            if (rootNode3.Attributes["name"].Value == "SBUserName") {
-                                rootNode3.ChildNodes[0].InnerText = webserviceusername;
+                            if (settingNode3.Attributes["name"].Value == "SBUserName") {
+                                settingNode3.ChildNodes[0].InnerText = webserviceusername;
                             }
 
-                            if (rootNode3.Attributes["name"].Value == "SBPassword") {
-                                rootNode3.ChildNodes[0].InnerText = webservicepassword;
+                            if (settingNode3.Attributes["name"].Value == "SBPassword") {
+                                settingNode3.ChildNodes[0].InnerText = webservicepassword;
                             }
                         }
                     }
