@@ -46,8 +46,7 @@ namespace PasswordEncryptor {
         /// </summary>
         private void btnEncrypt_Click(object sender, EventArgs e) {
             try {
-                string cryptoKey;
-                cryptoKey = "CRYPTO_KEY_PLACEHOLDER";
+                string cryptoKey = "CRYPTO_KEY_PLACEHOLDER";
 
                 // The non-short-circuit | evaluates all four comparisons, and any single empty box
                 // stops the run. Whitespace-only entries pass this check.
@@ -89,7 +88,6 @@ namespace PasswordEncryptor {
 
                     string webserviceusername = txtWSUserName.Text;
                     string webservicepassword = crypto.Encrypt(txtWSPassword.Text, cryptoKey);
-                    crypto = null;
 
                     //Go through the steps to replace all encrypted passwords with updated encrypted passwords.
 
@@ -100,11 +98,10 @@ namespace PasswordEncryptor {
                     XMLDoc.Load(txtSBX1Folder.Text + "\\SBX1.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode sectionNode = default(XmlNode);
                     // The settings section name includes the program's own name, so each file is
                     // searched under its own path. If the section is absent the file is still
                     // saved, with no values changed and no warning.
-                    sectionNode = XMLDoc.SelectSingleNode("/configuration/userSettings/SBX1.My.MySettings");
+                    XmlNode sectionNode = XMLDoc.SelectSingleNode("/configuration/userSettings/SBX1.My.MySettings");
                     if (sectionNode != null) {
                         // Every child must carry a name attribute; a child without one, such as a
                         // comment node, makes Attributes["name"] null and aborts the whole run
@@ -138,9 +135,8 @@ namespace PasswordEncryptor {
                     XMLDoc2.Load(txtSBX2Folder.Text + "\\SBX2.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode sectionNode2 = default(XmlNode);
                     // Same steps as for SBX1, against the SBX2 file and settings section.
-                    sectionNode2 = XMLDoc2.SelectSingleNode("/configuration/userSettings/SBX2.My.MySettings");
+                    XmlNode sectionNode2 = XMLDoc2.SelectSingleNode("/configuration/userSettings/SBX2.My.MySettings");
                     if (sectionNode2 != null) {
                         foreach (XmlNode settingNode2 in sectionNode2.ChildNodes) {
                             if (settingNode2.Attributes["name"].Value == "ProxyServerUserName") {
@@ -167,9 +163,8 @@ namespace PasswordEncryptor {
                     XMLDoc3.Load(txtSBX3Folder.Text + "\\SBX3.EXE.Config");
 
                     //Load the config file in so parts of it can be changed.
-                    XmlNode sectionNode3 = default(XmlNode);
                     // Same steps as for SBX1, against the SBX3 file and settings section.
-                    sectionNode3 = XMLDoc3.SelectSingleNode("/configuration/userSettings/SBX3.My.MySettings");
+                    XmlNode sectionNode3 = XMLDoc3.SelectSingleNode("/configuration/userSettings/SBX3.My.MySettings");
                     if (sectionNode3 != null) {
                         foreach (XmlNode settingNode3 in sectionNode3.ChildNodes) {
                             if (settingNode3.Attributes["name"].Value == "ProxyServerUserName") {
